@@ -1,0 +1,25 @@
+' Reaches the program's forms as the program does, through their default instances, and raises
+' the events that the windowing system would.
+Friend Module Screens
+
+    ReadOnly Property Forms As KeyBoardTester.My.MyProject.MyForms
+        Get
+            Return KeyBoardTester.My.MyProject.Forms
+        End Get
+    End Property
+
+    ' Calls the control's protected On<Event> method, which runs the handlers of that event.
+    Sub Raise(target As Control, eventName As String, args As EventArgs)
+        GetType(Control).GetMethod("On" & eventName, BindingFlags.Instance Or BindingFlags.NonPublic).
+            Invoke(target, {args})
+    End Sub
+
+    ' The program keeps msgFile.bin and pageFileL.pg in its working folder: each test gets its own.
+    Function NewWorkingFolder() As String
+        Dim folder = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
+        Directory.CreateDirectory(folder)
+        Environment.CurrentDirectory = folder
+        Return folder
+    End Function
+
+End Module
