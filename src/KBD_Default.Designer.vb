@@ -781,7 +781,7 @@ Partial Class KBD_Default
         Me.ArrowLeftKey.Name = "KBD_39"
         Me.ArrowLeftKey.Size = New System.Drawing.Size(65, 58)
         Me.ArrowLeftKey.TabIndex = 0
-        Me.ArrowLeftKey.Text = "LEFT"
+        Me.ArrowLeftKey.Text = "RIGHT"
         Me.ArrowLeftKey.UseVisualStyleBackColor = True
         '
         'ArrowUpKey
@@ -799,7 +799,7 @@ Partial Class KBD_Default
         Me.ArrowRightKey.Name = "KBD_37"
         Me.ArrowRightKey.Size = New System.Drawing.Size(65, 58)
         Me.ArrowRightKey.TabIndex = 0
-        Me.ArrowRightKey.Text = "RIGHT"
+        Me.ArrowRightKey.Text = "LEFT"
         Me.ArrowRightKey.UseVisualStyleBackColor = True
         '
         'RightControlKey
@@ -1244,7 +1244,6 @@ Partial Class KBD_Default
         Me.Controls.Add(Me.TabKey)
         Me.Controls.Add(Me.BackquoteKey)
         Me.Controls.Add(Me.EscapeKey)
-        Me.Enabled = False
         Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
         Me.KeyPreview = True
         Me.MaximumSize = New System.Drawing.Size(1571, 420)

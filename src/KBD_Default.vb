@@ -10,9 +10,6 @@ Public Class KBD_Default
         Dim c_color As Color = Color.SeaGreen
         Try
             Dim tempBtn As New Button
-            ' Concatenation gives the numeric code, so A looks up "KBD_65"; a code with no such
-            ' button throws here and goes to the Catch.
-            tempBtn = Me.Controls.Find("KBD_" & e.KeyCode, True)(0)
             If e.KeyCode = Keys.ShiftKey Then
                 RightShiftKey.BackColor = c_color
                 LeftShiftKey.BackColor = c_color
@@ -23,6 +20,9 @@ Public Class KBD_Default
                 RightAltKey.BackColor = c_color
                 LeftAltKey.BackColor = c_color
             Else
+                ' Concatenation gives the numeric code, so A looks up "KBD_65"; a code with no such
+                ' button throws here and goes to the Catch.
+                tempBtn = Me.Controls.Find("KBD_" & e.KeyCode, True)(0)
                 tempBtn.BackColor = c_color
             End If
         Catch ex As Exception
@@ -37,7 +37,6 @@ Public Class KBD_Default
         Dim c_color As Color = Color.Salmon
         Try
             Dim tempBtn As New Button
-            tempBtn = Me.Controls.Find("KBD_" & e.KeyCode, True)(0)
             If e.KeyCode = Keys.ShiftKey Then
                 RightShiftKey.BackColor = c_color
                 LeftShiftKey.BackColor = c_color
@@ -48,6 +47,7 @@ Public Class KBD_Default
                 RightAltKey.BackColor = c_color
                 LeftAltKey.BackColor = c_color
             Else
+                tempBtn = Me.Controls.Find("KBD_" & e.KeyCode, True)(0)
                 tempBtn.BackColor = c_color
             End If
         Catch ex As Exception

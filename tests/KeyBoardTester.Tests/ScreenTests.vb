@@ -45,4 +45,46 @@ Public Class ScreenTests
         Forms.Touch_default = Nothing
     End Sub
 
+    <Fact>
+    Sub KeysLightOnPressAndReleaseAndKeysWithNoButtonShowInTheOptionalArea()
+        Dim screen = Forms.KBD_Default
+        screen.Show()
+        screen.Activate()
+        ' A comes from the X server as a user types it: a disabled screen gets no key.
+        Dim typed = Function(action As String, lit As Color)
+                        Process.Start("xdotool", action & " a").WaitForExit()
+                        For wait = 1 To 100
+                            Application.DoEvents()
+                            If screen.AKey.BackColor = lit Then Exit For
+                            Thread.Sleep(20)
+                        Next
+                        Return screen.AKey.BackColor
+                    End Function
+        Assert.Equal(Color.Salmon, typed("keydown", Color.Salmon))
+        Assert.Equal(Color.SeaGreen, typed("keyup", Color.SeaGreen))
+        Dim misc = screen.MiscKey.Text
+        Raise(screen, "KeyDown", New KeyEventArgs(Keys.ShiftKey))
+        Assert.Equal(Color.Salmon, screen.LeftShiftKey.BackColor)
+        Assert.Equal(Color.Salmon, screen.RightShiftKey.BackColor)
+        Assert.Equal(misc, screen.MiscKey.Text)
+        Raise(screen, "KeyUp", New KeyEventArgs(Keys.F13))
+        Assert.Equal("124", screen.KC_lable.Text)
+        Assert.Equal("F13", screen.MiscKey.Text)
+        Forms.KBD_Default = Nothing
+    End Sub
+
+    <Fact>
+    Sub ClosingTheKeyboardScreenDeletesOneFileEachTime()
+        Forms.KBD_Default.Show()
+        Forms.KBD_Default.Close()
+        Application.DoEvents()
+        Assert.False(File.Exists("pageFileL.pg"))
+        Assert.True(File.Exists("msgFile.bin"))
+        Forms.KBD_Default.Show()
+        Forms.KBD_Default.Close()
+        Application.DoEvents()
+        Assert.False(File.Exists("msgFile.bin"))
+        Forms.Form1 = Nothing
+    End Sub
+
 End Class
