@@ -60,6 +60,9 @@ B: KEY=180001f f800000040000000
         Using main As New Form1()
             Assert.Equal("English_United_States", main.getLayout("00000409"))
             Assert.Equal("Default", main.getLayout("0000047F"))
+            ' Ids whose labels have letters, leading zeros or slips in other forms than X2 writes.
+            Assert.Equal({"French_Standard", "English_Australian", "Icelandic", "English_South_Africa"},
+                         {"0000040C", "00000C09", "0000040F", "00001C09"}.Select(Function(id) main.getLayout(id)))
             Assert.Throws(Of InvalidCastException)(Function() main.getLayout(""))
         End Using
     End Sub
