@@ -38,6 +38,9 @@ Public Class ScreenTests
         screen.Show()
         Dim start = Function() (GetType(Touch_default).GetField("x1", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(screen),
                                 GetType(Touch_default).GetField("y1", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(screen))
+        ' The screen has an area that holds the points touched.
+        Assert.True(screen.ClientRectangle.Contains(10, 20))
+        Assert.True(screen.ClientRectangle.Contains(30, 40))
         Raise(screen, "MouseClick", New MouseEventArgs(MouseButtons.Left, 1, 10, 20, 0))
         Assert.Equal((CObj(10), CObj(20)), start())
         Raise(screen, "MouseMove", New MouseEventArgs(MouseButtons.None, 0, 30, 40, 0))
