@@ -36,8 +36,8 @@ Public Class ScreenTests
     Sub ATouchStartsWhereItClicksAndDrawsFromThere()
         Dim screen = Forms.Touch_default
         screen.Show()
-        Dim start = Function() (GetType(Touch_default).GetField("x1", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(screen),
-                                GetType(Touch_default).GetField("y1", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(screen))
+        Dim field = Function(name As String) GetType(Touch_default).GetField(name, BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(screen)
+        Dim start = Function() (field("x1"), field("y1"))
         ' The screen has an area that holds the points touched.
         Assert.True(screen.ClientRectangle.Contains(10, 20))
         Assert.True(screen.ClientRectangle.Contains(30, 40))
