@@ -42,6 +42,8 @@ Public Class Form1
                 selDevice.Text = selDevice.Items(0).ToString
 
         Next
+        r.Dispose()
+        wmi.Dispose()
 
     End Sub
     Shared Function GetDateTime() As Date
@@ -382,6 +384,8 @@ Public Class Form1
             End If
 
         Next
+        r.Dispose()
+        wmi.Dispose()
     End Sub
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click

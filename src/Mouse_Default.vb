@@ -64,6 +64,7 @@ Public Class Mouse_Default
             y2 = e.Y
             g = Panel1.CreateGraphics()
             g.DrawLine(pen1, x1, y1, x2, y2)
+            g.Dispose()
             x1 = x2
             y1 = y2
         End If

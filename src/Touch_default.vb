@@ -21,6 +21,7 @@ Public Class Touch_default
             y2 = e.Y
             g = CreateGraphics()
             g.DrawLine(pen1, x1, y1, x2, y2)
+            g.Dispose()
             x1 = x2
             y1 = y2
 

@@ -5,6 +5,8 @@
 Namespace System.Management
 
     Public Class ManagementObjectSearcher
+        Inherits ComponentModel.Component
+
         Private ReadOnly className As String
 
         ' The scope is root\cimv2 for every caller; only the class after FROM is read.
@@ -57,7 +59,7 @@ Namespace System.Management
     End Class
 
     Public Class ManagementObjectCollection
-        Implements IEnumerable
+        Implements IEnumerable, IDisposable
 
         Private ReadOnly objects As List(Of ManagementBaseObject)
 
@@ -68,6 +70,10 @@ Namespace System.Management
         Public Function GetEnumerator() As IEnumerator Implements IEnumerable.GetEnumerator
             Return objects.GetEnumerator()
         End Function
+
+        ' The objects are read from a file and hold nothing to release.
+        Public Sub Dispose() Implements IDisposable.Dispose
+        End Sub
     End Class
 
     Public Class ManagementBaseObject

@@ -9,7 +9,7 @@ Public Class ScreenTests
     End Sub
 
     <Fact>
-    Sub MouseButtonsLightTheirIndicatorsAndTheWheelMovesTheBar()
+    Sub MouseButtonsLightTheirIndicatorsTheWheelMovesTheBarAndADragReleasesItsGraphics()
         Dim screen = Forms.Mouse_Default
         screen.Show()
         For Each indicator In {(MouseButtons.Left, screen.Lclick), (MouseButtons.Right, screen.Rclick),
@@ -29,6 +29,9 @@ Public Class ScreenTests
             wheel(120)
         Next
         Assert.Equal(99, screen.Scrollbar.Value)
+        Raise(screen.Panel1, "MouseDown", New MouseEventArgs(MouseButtons.Left, 1, 10, 10, 0))
+        Raise(screen.Panel1, "MouseMove", New MouseEventArgs(MouseButtons.Left, 0, 20, 20, 0))
+        Assert.True(Released(screen, "g"))
         Forms.Mouse_Default = Nothing
     End Sub
 
@@ -45,6 +48,7 @@ Public Class ScreenTests
         Assert.Equal((CObj(10), CObj(20)), start())
         Raise(screen, "MouseMove", New MouseEventArgs(MouseButtons.None, 0, 30, 40, 0))
         Assert.Equal((CObj(30), CObj(40)), start())
+        Assert.True(Released(screen, "g"))
         Forms.Touch_default = Nothing
     End Sub
 

@@ -14,6 +14,17 @@ Friend Module Screens
             Invoke(target, {args})
     End Sub
 
+    ' Whether the Graphics that the screen's field holds is disposed: drawing with it then fails.
+    Function Released(screen As Form, field As String) As Boolean
+        Dim drawing = CType(screen.GetType().GetField(field, BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(screen), Graphics)
+        Try
+            drawing.DrawLine(Pens.Red, 0, 0, 1, 1)
+            Return False
+        Catch ex As ArgumentException
+            Return True
+        End Try
+    End Function
+
     ' The program keeps msgFile.bin and pageFileL.pg in its working folder: each test gets its own.
     Function NewWorkingFolder() As String
         Dim folder = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
