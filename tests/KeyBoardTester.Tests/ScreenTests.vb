@@ -31,7 +31,7 @@ Public Class ScreenTests
         Assert.Equal(99, screen.Scrollbar.Value)
         Raise(screen.Panel1, "MouseDown", New MouseEventArgs(MouseButtons.Left, 1, 10, 10, 0))
         Raise(screen.Panel1, "MouseMove", New MouseEventArgs(MouseButtons.Left, 0, 20, 20, 0))
-        Assert.True(Released(screen, "g"))
+        Assert.True(Released(Field(screen, "g")))
         Forms.Mouse_Default = Nothing
     End Sub
 
@@ -39,8 +39,7 @@ Public Class ScreenTests
     Sub ATouchStartsWhereItClicksAndDrawsFromThere()
         Dim screen = Forms.Touch_default
         screen.Show()
-        Dim field = Function(name As String) GetType(Touch_default).GetField(name, BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(screen)
-        Dim start = Function() (field("x1"), field("y1"))
+        Dim start = Function() (Field(screen, "x1"), Field(screen, "y1"))
         ' The screen has an area that holds the points touched.
         Assert.True(screen.ClientRectangle.Contains(10, 20))
         Assert.True(screen.ClientRectangle.Contains(30, 40))
@@ -48,7 +47,7 @@ Public Class ScreenTests
         Assert.Equal((CObj(10), CObj(20)), start())
         Raise(screen, "MouseMove", New MouseEventArgs(MouseButtons.None, 0, 30, 40, 0))
         Assert.Equal((CObj(30), CObj(40)), start())
-        Assert.True(Released(screen, "g"))
+        Assert.True(Released(Field(screen, "g")))
         Forms.Touch_default = Nothing
     End Sub
 

@@ -14,9 +14,13 @@ Friend Module Screens
             Invoke(target, {args})
     End Sub
 
-    ' Whether the Graphics that the screen's field holds is disposed: drawing with it then fails.
-    Function Released(screen As Form, field As String) As Boolean
-        Dim drawing = CType(screen.GetType().GetField(field, BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(screen), Graphics)
+    ' The value of one of the screen's private fields.
+    Function Field(screen As Form, name As String) As Object
+        Return screen.GetType().GetField(name, BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(screen)
+    End Function
+
+    ' Whether the Graphics is disposed: drawing with it then fails.
+    Function Released(drawing As Graphics) As Boolean
         Try
             drawing.DrawLine(Pens.Red, 0, 0, 1, 1)
             Return False
