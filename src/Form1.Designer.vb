@@ -24,9 +24,9 @@ Partial Class Form1
     Private Sub InitializeComponent()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(Form1))
         Me.GroupBox1 = New System.Windows.Forms.GroupBox()
-        Me.Button3 = New System.Windows.Forms.Button()
-        Me.Button2 = New System.Windows.Forms.Button()
-        Me.Button1 = New System.Windows.Forms.Button()
+        Me.TouchTestButton = New System.Windows.Forms.Button()
+        Me.MouseTestButton = New System.Windows.Forms.Button()
+        Me.KeyboardTestButton = New System.Windows.Forms.Button()
         Me.selDevice = New System.Windows.Forms.ComboBox()
         Me.SysName = New System.Windows.Forms.Label()
         Me.Label1 = New System.Windows.Forms.Label()
@@ -36,9 +36,9 @@ Partial Class Form1
         '
         'GroupBox1
         '
-        Me.GroupBox1.Controls.Add(Me.Button3)
-        Me.GroupBox1.Controls.Add(Me.Button2)
-        Me.GroupBox1.Controls.Add(Me.Button1)
+        Me.GroupBox1.Controls.Add(Me.TouchTestButton)
+        Me.GroupBox1.Controls.Add(Me.MouseTestButton)
+        Me.GroupBox1.Controls.Add(Me.KeyboardTestButton)
         Me.GroupBox1.Controls.Add(Me.selDevice)
         Me.GroupBox1.Controls.Add(Me.SysName)
         Me.GroupBox1.Controls.Add(Me.Label1)
@@ -50,35 +50,35 @@ Partial Class Form1
         Me.GroupBox1.TabStop = False
         Me.GroupBox1.Text = "KeyBoard Details"
         '
-        'Button3
+        'TouchTestButton
         '
-        Me.Button3.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Button3.Location = New System.Drawing.Point(335, 298)
-        Me.Button3.Name = "Button3"
-        Me.Button3.Size = New System.Drawing.Size(196, 72)
-        Me.Button3.TabIndex = 7
-        Me.Button3.Text = "Test TouchScreen"
-        Me.Button3.UseVisualStyleBackColor = True
+        Me.TouchTestButton.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.TouchTestButton.Location = New System.Drawing.Point(335, 298)
+        Me.TouchTestButton.Name = "TouchTestButton"
+        Me.TouchTestButton.Size = New System.Drawing.Size(196, 72)
+        Me.TouchTestButton.TabIndex = 7
+        Me.TouchTestButton.Text = "Test TouchScreen"
+        Me.TouchTestButton.UseVisualStyleBackColor = True
         '
-        'Button2
+        'MouseTestButton
         '
-        Me.Button2.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Button2.Location = New System.Drawing.Point(177, 297)
-        Me.Button2.Name = "Button2"
-        Me.Button2.Size = New System.Drawing.Size(151, 73)
-        Me.Button2.TabIndex = 6
-        Me.Button2.Text = "Test Mouse"
-        Me.Button2.UseVisualStyleBackColor = True
+        Me.MouseTestButton.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.MouseTestButton.Location = New System.Drawing.Point(177, 297)
+        Me.MouseTestButton.Name = "MouseTestButton"
+        Me.MouseTestButton.Size = New System.Drawing.Size(151, 73)
+        Me.MouseTestButton.TabIndex = 6
+        Me.MouseTestButton.Text = "Test Mouse"
+        Me.MouseTestButton.UseVisualStyleBackColor = True
         '
-        'Button1
+        'KeyboardTestButton
         '
-        Me.Button1.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Button1.Location = New System.Drawing.Point(6, 297)
-        Me.Button1.Name = "Button1"
-        Me.Button1.Size = New System.Drawing.Size(165, 73)
-        Me.Button1.TabIndex = 5
-        Me.Button1.Text = "Test KeyBoard"
-        Me.Button1.UseVisualStyleBackColor = True
+        Me.KeyboardTestButton.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.KeyboardTestButton.Location = New System.Drawing.Point(6, 297)
+        Me.KeyboardTestButton.Name = "KeyboardTestButton"
+        Me.KeyboardTestButton.Size = New System.Drawing.Size(165, 73)
+        Me.KeyboardTestButton.TabIndex = 5
+        Me.KeyboardTestButton.Text = "Test KeyBoard"
+        Me.KeyboardTestButton.UseVisualStyleBackColor = True
         '
         'selDevice
         '
@@ -143,7 +143,7 @@ Partial Class Form1
     Friend WithEvents SysName As Windows.Forms.Label
     Friend WithEvents Label1 As Windows.Forms.Label
     Friend WithEvents selDevice As Windows.Forms.ComboBox
-    Friend WithEvents Button1 As Windows.Forms.Button
-    Friend WithEvents Button2 As Windows.Forms.Button
-    Friend WithEvents Button3 As Windows.Forms.Button
+    Friend WithEvents KeyboardTestButton As Windows.Forms.Button
+    Friend WithEvents MouseTestButton As Windows.Forms.Button
+    Friend WithEvents TouchTestButton As Windows.Forms.Button
 End Class

@@ -388,17 +388,17 @@ Public Class Form1
         wmi.Dispose()
     End Sub
 
-    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
+    Private Sub KeyboardTestButton_Click(sender As Object, e As EventArgs) Handles KeyboardTestButton.Click
         ' Hiding rather than closing keeps this form and its device list alive while the test
         ' screen is open.
         KBD_Default.Show()
         Me.Hide()
     End Sub
-    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
+    Private Sub MouseTestButton_Click(sender As Object, e As EventArgs) Handles MouseTestButton.Click
         Mouse_Default.Show()
         Me.Hide()
     End Sub
-    Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
+    Private Sub TouchTestButton_Click(sender As Object, e As EventArgs) Handles TouchTestButton.Click
         Touch_default.Show()
         Me.Hide()
     End Sub

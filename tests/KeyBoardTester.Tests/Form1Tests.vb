@@ -73,11 +73,11 @@ B: KEY=180001f f800000040000000
         File.WriteAllBytes("msgFile.bin", {})
         File.WriteAllBytes("pageFileL.pg", {})
         Dim main = Forms.Form1
-        Raise(main.Button1, "Click", EventArgs.Empty)
+        Raise(main.KeyboardTestButton, "Click", EventArgs.Empty)
         Assert.True(Forms.KBD_Default.Visible)
-        Raise(main.Button2, "Click", EventArgs.Empty)
+        Raise(main.MouseTestButton, "Click", EventArgs.Empty)
         Assert.True(Forms.Mouse_Default.Visible)
-        Raise(main.Button3, "Click", EventArgs.Empty)
+        Raise(main.TouchTestButton, "Click", EventArgs.Empty)
         Assert.True(Forms.Touch_default.Visible)
         Assert.False(main.Visible)
         Forms.KBD_Default = Nothing
