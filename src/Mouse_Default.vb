@@ -8,7 +8,7 @@ Public Class Mouse_Default
     Dim pen1 As New Pen(Color.Red)
     Dim mousePressed As Integer = 0
 
-    Private Sub Form3_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub Mouse_Default_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Me.TopMost = True
         ' The file name is relative, so it is looked up in the current working directory. If the
         ' file is absent, the form hides itself.
@@ -17,7 +17,7 @@ Public Class Mouse_Default
         End If
     End Sub
 
-    Private Sub Form3_MouseUp(sender As Object, e As MouseEventArgs) Handles Panel1.MouseUp
+    Private Sub Panel1_MouseUp(sender As Object, e As MouseEventArgs) Handles Panel1.MouseUp
 
         ' Buttons are matched by their enum name, so XButton1 and XButton2 change no indicator.
         If e.Button.ToString() = "Right" Then
@@ -29,7 +29,7 @@ Public Class Mouse_Default
         End If
         mousePressed = 0
     End Sub
-    Private Sub Mouse_Default_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Panel1.MouseDown
+    Private Sub Panel1_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Panel1.MouseDown
         mousePressed = 1
         If (e.Button.ToString() = "Right") Then
             Rclick.BackColor = Color.Cornsilk

@@ -32,9 +32,9 @@ Public Class Touch_default
 
     End Sub
     ''' <summary>
-    ''' This runs on MouseClick and moves the next segment's start to the click point.
+    ''' Moves the next segment's start to the click point.
     ''' </summary>
-    Private Sub Touch_default_GotFocus(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseClick
+    Private Sub Touch_default_MouseClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseClick
         Try
             x1 = e.X
             y1 = e.Y
