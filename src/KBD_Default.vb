@@ -9,7 +9,6 @@ Public Class KBD_Default
     Private Sub KBD_Default_KeyUp(sender As Object, e As KeyEventArgs) Handles MyBase.KeyUp
         Dim c_color As Color = Color.SeaGreen
         Try
-            Dim tempBtn As New Button
             If e.KeyCode = Keys.ShiftKey Then
                 RightShiftKey.BackColor = c_color
                 LeftShiftKey.BackColor = c_color
@@ -22,8 +21,7 @@ Public Class KBD_Default
             Else
                 ' Concatenation gives the numeric code, so A looks up "KBD_65"; a code with no such
                 ' button throws here and goes to the Catch.
-                tempBtn = Me.Controls.Find("KBD_" & e.KeyCode, True)(0)
-                tempBtn.BackColor = c_color
+                Me.Controls.Find("KBD_" & e.KeyCode, True)(0).BackColor = c_color
             End If
         Catch ex As Exception
             ' The label shows the numeric code, the button the Keys name.
@@ -36,7 +34,6 @@ Public Class KBD_Default
         ' Salmon on press, sea green on release, so a key left salmon never reported its release.
         Dim c_color As Color = Color.Salmon
         Try
-            Dim tempBtn As New Button
             If e.KeyCode = Keys.ShiftKey Then
                 RightShiftKey.BackColor = c_color
                 LeftShiftKey.BackColor = c_color
@@ -47,8 +44,7 @@ Public Class KBD_Default
                 RightAltKey.BackColor = c_color
                 LeftAltKey.BackColor = c_color
             Else
-                tempBtn = Me.Controls.Find("KBD_" & e.KeyCode, True)(0)
-                tempBtn.BackColor = c_color
+                Me.Controls.Find("KBD_" & e.KeyCode, True)(0).BackColor = c_color
             End If
         Catch ex As Exception
             KC_lable.Text = e.KeyCode
